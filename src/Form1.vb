@@ -8,118 +8,118 @@ Public Class Form1
     ''' same change in both handlers.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim msg As String = TextBox1.Text
+        Dim millimetres As String = TextBox1.Text
 
         ' The text is never normalised, so decimal sizes list both the dot and the comma form,
         ' plus a trailing-zero form where one is written. Whole sizes such as "1" or "2" match
         ' only without a decimal part.
-        If msg = "1.50" Or msg = "1.5" Or msg = "1,5" Or msg = "1,50" Then
+        If millimetres = "1.50" Or millimetres = "1.5" Or millimetres = "1,5" Or millimetres = "1,50" Then
             Label1.Text = "000 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             ' Label3 sits beside the text box and names the unit of what was typed. That is why it
             ' is set in every branch, including the no-match one.
             Label3.Text = "mm"
-        ElseIf msg = "1.25" Or msg = "1,25" Then
+        ElseIf millimetres = "1.25" Or millimetres = "1,25" Then
             Label1.Text = "4/0 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "1" Then
+        ElseIf millimetres = "1" Then
             Label1.Text = "5/0 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "0.75" Or msg = "0,75" Then
+        ElseIf millimetres = "0.75" Or millimetres = "0,75" Then
             Label1.Text = "6/0"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "0.5" Or msg = "0.50" Or msg = "0,5" Or msg = "0,50" Then
+        ElseIf millimetres = "0.5" Or millimetres = "0.50" Or millimetres = "0,5" Or millimetres = "0,50" Then
             Label1.Text = "8/0 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "1.75" Or msg = "1,75" Then
+        ElseIf millimetres = "1.75" Or millimetres = "1,75" Then
             Label1.Text = "00 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "2" Then
+        ElseIf millimetres = "2" Then
             Label1.Text = "0 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "2.25" Or msg = "2,25" Then
+        ElseIf millimetres = "2.25" Or millimetres = "2,25" Then
             Label1.Text = "1 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "2.5" Or msg = "2,5" Or msg = "2,50" Or msg = "2.50" Then
+        ElseIf millimetres = "2.5" Or millimetres = "2,5" Or millimetres = "2,50" Or millimetres = "2.50" Then
             Label1.Text = "1,5 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "2.75" Or msg = "2,75" Then
+        ElseIf millimetres = "2.75" Or millimetres = "2,75" Then
             Label1.Text = "2 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "3" Then
+        ElseIf millimetres = "3" Then
             Label1.Text = "2,5 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "3.25" Or msg = "3,25" Then
+        ElseIf millimetres = "3.25" Or millimetres = "3,25" Then
             Label1.Text = "3 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "3.5" Or msg = "3.50" Or msg = "3,5" Or msg = "3,50" Then
+        ElseIf millimetres = "3.5" Or millimetres = "3.50" Or millimetres = "3,5" Or millimetres = "3,50" Then
             Label1.Text = "4 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "3.75" Or msg = "3,75" Then
+        ElseIf millimetres = "3.75" Or millimetres = "3,75" Then
             Label1.Text = "5 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "4" Then
+        ElseIf millimetres = "4" Then
             Label1.Text = "6 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "4.5" Or msg = "4,5" Or msg = "4.50" Or msg = "4,50" Then
+        ElseIf millimetres = "4.5" Or millimetres = "4,5" Or millimetres = "4.50" Or millimetres = "4,50" Then
             Label1.Text = "7 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "5" Then
+        ElseIf millimetres = "5" Then
             Label1.Text = "8 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "5.5" Or msg = "5.50" Or msg = "5,5" Or msg = "5,50" Then
+        ElseIf millimetres = "5.5" Or millimetres = "5.50" Or millimetres = "5,5" Or millimetres = "5,50" Then
             Label1.Text = "9 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "6" Then
+        ElseIf millimetres = "6" Then
             Label1.Text = "10 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "6.5" Or msg = "6.50" Or msg = "6,5" Or msg = "6,50" Then
+        ElseIf millimetres = "6.5" Or millimetres = "6.50" Or millimetres = "6,5" Or millimetres = "6,50" Then
             Label1.Text = "10,5 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "8" Then
+        ElseIf millimetres = "8" Then
             Label1.Text = "11 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "9" Then
+        ElseIf millimetres = "9" Then
             Label1.Text = "13 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "10" Then
+        ElseIf millimetres = "10" Then
             Label1.Text = "15 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "12.75" Or msg = "12,75" Then
+        ElseIf millimetres = "12.75" Or millimetres = "12,75" Then
             Label1.Text = "17 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "15" Then
+        ElseIf millimetres = "15" Then
             Label1.Text = "19 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "19" Then
+        ElseIf millimetres = "19" Then
             Label1.Text = "35 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
-        ElseIf msg = "25" Then
+        ElseIf millimetres = "25" Then
             Label1.Text = "50 US"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "mm"
@@ -138,118 +138,118 @@ Public Class Form1
     ''' "2,5 mm", while in Button2_Click it is 1.5 mm and gives "000 US".
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim msg2 As String = TextBox1.Text
+        Dim usNumber As String = TextBox1.Text
 
         ' "000", "00" and "0" are distinct sizes, and exact string comparison keeps them apart.
         ' Every branch tests different strings, so the order of the branches does not change any
         ' result.
-        If msg2 = "000" Then
+        If usNumber = "000" Then
             Label1.Text = "1,5 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "4/0" Then
+        ElseIf usNumber = "4/0" Then
             Label1.Text = "1,25 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
 
-        ElseIf msg2 = "5/0" Then
+        ElseIf usNumber = "5/0" Then
             Label1.Text = "1,0 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
 
-        ElseIf msg2 = "6/0" Then
+        ElseIf usNumber = "6/0" Then
             Label1.Text = "0,75 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "8/0" Then
+        ElseIf usNumber = "8/0" Then
             Label1.Text = "0,5 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "00" Then
+        ElseIf usNumber = "00" Then
             Label1.Text = "1,75 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "0" Then
+        ElseIf usNumber = "0" Then
             Label1.Text = "2,0 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "1" Then
+        ElseIf usNumber = "1" Then
             Label1.Text = "2,25 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "1,5" Or msg2 = "1.5" Or msg2 = "1.50" Or msg2 = "1,50" Then
+        ElseIf usNumber = "1,5" Or usNumber = "1.5" Or usNumber = "1.50" Or usNumber = "1,50" Then
             Label1.Text = "2,5 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "2" Then
+        ElseIf usNumber = "2" Then
             Label1.Text = "2,75 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "2.5" Or msg2 = "2,5" Or msg2 = "2.50" Or msg2 = "2,50" Then
+        ElseIf usNumber = "2.5" Or usNumber = "2,5" Or usNumber = "2.50" Or usNumber = "2,50" Then
             Label1.Text = "3,0 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "3" Then
+        ElseIf usNumber = "3" Then
             Label1.Text = "3,25 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "4" Then
+        ElseIf usNumber = "4" Then
             Label1.Text = "3,5 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "5" Then
+        ElseIf usNumber = "5" Then
             Label1.Text = "3,75 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "6" Then
+        ElseIf usNumber = "6" Then
             Label1.Text = "4,0 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "7" Then
+        ElseIf usNumber = "7" Then
             Label1.Text = "4,5 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "8" Then
+        ElseIf usNumber = "8" Then
             Label1.Text = "5,0 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "9" Then
+        ElseIf usNumber = "9" Then
             Label1.Text = "5,5 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "10" Then
+        ElseIf usNumber = "10" Then
             Label1.Text = "6,0 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "10.5" Or msg2 = "10.50" Or msg2 = "10,5" Or msg2 = "10,50" Then
+        ElseIf usNumber = "10.5" Or usNumber = "10.50" Or usNumber = "10,5" Or usNumber = "10,50" Then
             Label1.Text = "6.5 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "11" Then
+        ElseIf usNumber = "11" Then
             Label1.Text = "8,0 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "13" Then
+        ElseIf usNumber = "13" Then
             Label1.Text = "9,0 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "15" Then
+        ElseIf usNumber = "15" Then
             Label1.Text = "10 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "17" Then
+        ElseIf usNumber = "17" Then
             Label1.Text = "12,75 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "19" Then
+        ElseIf usNumber = "19" Then
             Label1.Text = "15 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "35" Then
+        ElseIf usNumber = "35" Then
             Label1.Text = "19 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
-        ElseIf msg2 = "50" Then
+        ElseIf usNumber = "50" Then
             Label1.Text = "25 mm"
             Label2.Text = "Το αντίστοιχο νούμερο βελόνας είναι:"
             Label3.Text = "US"
