@@ -86,7 +86,7 @@ Public Class Form1Tests
         Dim standIn = Path.Combine(folder, "http:", "dorlevik.gr")
         Directory.CreateDirectory(Path.GetDirectoryName(standIn))
         File.WriteAllText(standIn, "#!/bin/sh" & vbLf & "touch '" & marker & "'" & vbLf)
-        Process.Start("chmod", "+x """ & standIn & """").WaitForExit()
+        Run("chmod", "+x """ & standIn & """")
         Dim oldPath = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", folder & ":" & oldPath)
         Try
